@@ -375,7 +375,7 @@ Friend Class frmMain
 
         caculate1.controlControl(aControl) '------ Controlobjekt festlegen  ------
 
-        If aControl.Name = "lblYears" Or aControl.Name = "lblMonths" Or aControl.Name = "lblWeeks" Or aControl.Name = "lblDays" Then
+        If aControl.Name = "lblYears" Or aControl.Name = "lblMonths" Or aControl.Name = "lblWeeks" Or aControl.Name = "lblDays" Or aControl.Name = "lblHhmmss" Then
             '------ Die Datenerfassung aus den verschiedenen Zeitabschnitten  ------
 
             If caculate1.IsTime(lblHhmmss.Text) = False Then
