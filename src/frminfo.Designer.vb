@@ -1,14 +1,5 @@
 Partial Class frminfo
 #Region "Windows Form Designer generated code "
-    Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
-        If Disposing AndAlso components IsNot Nothing Then
-            components.Dispose()
-        End If
-        MyBase.Dispose(Disposing)
-    End Sub
-
-    Private components As System.ComponentModel.IContainer
-
 	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.lblProgram = New System.Windows.Forms.Label
         Me.btnOK = New System.Windows.Forms.Button

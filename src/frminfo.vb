@@ -6,7 +6,7 @@ Friend Class frminfo
 #Region "Upgrade Support "
 	Private Shared m_vb6FormDefInstance As frminfo
 
-    Public Shared Property DefInstance() As frminfo
+    Public Shared ReadOnly Property DefInstance() As frminfo
         Get
             ' A new form is built when none exists or the old one was disposed.
             If m_vb6FormDefInstance Is Nothing OrElse m_vb6FormDefInstance.IsDisposed Then
@@ -14,9 +14,6 @@ Friend Class frminfo
             End If
             DefInstance = m_vb6FormDefInstance
         End Get
-        Set(ByVal Value As frminfo)
-            m_vb6FormDefInstance = Value
-        End Set
     End Property
 #End Region 
 
