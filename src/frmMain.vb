@@ -352,18 +352,22 @@ Friend Class frmMain
         lblHhmmss.Text = "00:00:00"
         ' Löschen der Box
 
+        ' The pending operator takes the current entry into the running total, as in btnSum_Click.
+        ' With none pending, at the start or after =, the entry starts the total.
+        If strOperator = "Plus" Then
+            dblSeconds1 = dblSeconds1 + dblSeconds
+        ElseIf strOperator = "Minus" Then
+            dblSeconds1 = dblSeconds1 - dblSeconds
+        Else
+            dblSeconds1 = dblSeconds
+        End If
+
         If Index = 1 Then '------ Hier wird Plus + aufgrufen  -------
 
-            ' Plus adds the current entry to the running total.
-            dblSeconds1 = dblSeconds1 + dblSeconds
             strOperator = "Plus"
 
         Else '------ Hier wird Minus - aufgrufen ------
 
-            ' Minus does not add to the running total. The current entry alone becomes the value
-            ' to subtract from, replacing any earlier total, and btnSum_Click subtracts the next
-            ' entry.
-            dblSeconds1 = dblSeconds
             strOperator = "Minus"
 
         End If
@@ -431,8 +435,8 @@ Friend Class frmMain
 
         Else
 
-            ' Clearing the operator while dblSeconds1 keeps the result lets the next + or -
-            ' continue from that result.
+            ' Clearing the operator lets the next + or - continue from the shown result, which
+            ' btnoperat_Click then takes as the start of the total.
             strOperator = ""
             'hier werden die Sekunden wieder in  Tage Monat jahr umgewandelt
             blnDisplaychange = True
@@ -572,11 +576,12 @@ Friend Class frmMain
 
     ''' <summary>
     ''' Activated fires every time the window regains focus, for example after the info dialog
-    ''' closes. Each time, the unit goes back to "ss" and the key locks to their start pattern,
-    ''' while the shown values are not cleared.
+    ''' closes. Only the first time, at the start, when no unit is set yet, does the unit go to
+    ''' "ss" and the key locks to their start pattern; later the shown unit and locks stay.
     ''' </summary>
     Private Sub frmMain_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 
+        If strUniton <> "" Then Exit Sub
         strUniton = "ss"
         caculate1.Keylock(False, False, False, True, False, True, False) 'true / false Freigabe und sperrung der Tasten
 
@@ -611,6 +616,10 @@ Friend Class frmMain
         End If
 
         If System.Drawing.ColorTranslator.ToOle(lblWeeks.BackColor) = System.Drawing.ColorTranslator.ToOle(System.Drawing.SystemColors.Window) Then
+            caculate1.Keycodecontrol(KeyCode, Shift, True, True, True, False, True, False, True) 'true / false Freigabeund sperrung der Tasten
+        End If
+
+        If System.Drawing.ColorTranslator.ToOle(lblDays.BackColor) = System.Drawing.ColorTranslator.ToOle(System.Drawing.SystemColors.Window) Then
             caculate1.Keycodecontrol(KeyCode, Shift, True, True, True, False, True, False, True) 'true / false Freigabeund sperrung der Tasten
         End If
 

@@ -3,15 +3,20 @@ Public Class JobTests
 
 	<Fact>
 	Public Sub Start_OpensAtSecondsWithTheKeypadUnlocked()
+		' Gui returns the window once frmMain_Activated has unlocked the keypad at the start.
 		Run(Sub()
 			Assert.Same(Timecaculator.My.MyProject.Forms.frmMain, frmMain.DefInstance)
 			Assert.Equal("Zeitrechner", Window.Text)
-			Window.btnUnit.PerformClick()
-			GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Window, New Object() {EventArgs.Empty})
-			Assert.Equal("ss", Window.strUniton)
 			Assert.True(Window.btnLetter(0).Enabled And Window.btnUnit.Enabled And Window.btnSum.Enabled And Window.btnTab.Enabled)
 			Assert.False(Window.btnDoublepoint.Enabled Or Window.btnDecimalpoint.Enabled)
-		End Sub, fromCE:=False)
+			' A later activation keeps the unit that is shown.
+			Type("90")
+			Window.btnUnit.PerformClick()
+			GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Window, New Object() {EventArgs.Empty})
+			Window.btnUnit.PerformClick()
+			Assert.True(Window.lblAhour.Visible)
+			Assert.Equal("00:01:30", Window.lblHhmmss.Text)
+		End Sub)
 	End Sub
 
 	<Fact>
@@ -71,6 +76,15 @@ Public Class JobTests
 			Window.btnSum.PerformClick()
 			Assert.Equal("5400", Window.lblInputDecimal.Text)
 			Assert.Equal("01:30:00", Window.lblHhmmss.Text)
+			' The shown result goes on, and each sign applies to the entry after it.
+			Window.btnOperat(1).PerformClick()
+			Type("600")
+			Window.btnOperat(2).PerformClick()
+			Type("1000")
+			Window.btnOperat(1).PerformClick()
+			Type("100")
+			Window.btnSum.PerformClick()
+			Assert.Equal("5100", Window.lblInputDecimal.Text)
 		End Sub)
 	End Sub
 
