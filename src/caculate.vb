@@ -28,7 +28,6 @@ End Function
 Function caculateMinute(ByRef dbltime As Double, ByRef strUniton As String, ByRef blnDisplaychange As Boolean) As Double
 Dim SeconndTime As Double
 
-	SeconndTime = dbltime
 	SeconndTime = dbltime / 60
 	
 	strUniton = "mm"
@@ -45,7 +44,6 @@ End Function
 Function caculateHours(ByRef dbltime As Double, ByRef strUniton As String) As Double
 Dim SeconndTime As Double
 
-	SeconndTime = dbltime
 	SeconndTime = dbltime / (60 * 60)
 	
 	strUniton = "hh"
@@ -58,7 +56,6 @@ End Function
 Function caculateDays(ByRef dbltime As Double, ByRef strUniton As String) As Double
 Dim SeconndTime As Double
 
-	SeconndTime = dbltime
 	SeconndTime = dbltime / (60 * 60 * 24)
 	
 	strUniton = "DD"
@@ -70,7 +67,6 @@ End Function
 Function caculateWeeks(ByRef dbltime As Double, ByRef strUniton As String) As Double
 Dim SeconndTime As Double
 
-	SeconndTime = dbltime
 	SeconndTime = dbltime / (60 * 60 * 24 * 7)
 	
 	strUniton = "WW"
@@ -83,7 +79,6 @@ End Function
 Function caculateMonth(ByRef dbltime As Double, ByRef strUniton As String) As Double
 Dim SeconndTime As Double
 	
-	SeconndTime = dbltime
 	' A month is a fixed 30 days, or 2592000 seconds.
 	SeconndTime = dbltime / (60 * 60 * 24 * 30)
 	
@@ -98,7 +93,6 @@ Function caculateYears(ByRef dbltime As Double, ByRef strUniton As String) As Do
 Dim SeconndTime As Double
 	
 	
-	SeconndTime = dbltime
 	SeconndTime = dbltime / (60 * 60 * 24 * 365)
 	
 	strUniton = "YY"
