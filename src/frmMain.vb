@@ -150,14 +150,11 @@ Friend Class frmMain
     End Sub
 
     Private Sub btnUnit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnUnit.Click
-        Dim strunit As String
-
-        strunit = strUniton '------ Die Variable strunit die Einheit  ------
         ' The unit codes are matched case-sensitively, so "mm" is minutes and "MM" is months. Each
         ' case converts the shown value to seconds by its own factor. Unless blnDisplaychange is
         ' set, it then calls the function named for the following unit in the order ss, mm, hh,
         ' DD, WW, MM, YY, with YY leading back to the seconds function.
-        Select Case strunit
+        Select Case strUniton
 
             Case "ss"
 
