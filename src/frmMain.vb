@@ -140,7 +140,7 @@ Friend Class frmMain
     End Sub
 
     Private Sub btnDoublepoint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnDoublepoint.Click
-        Dim lngBackColor As Double
+        Dim lngBackColor As Integer
 
         lngBackColor = System.Drawing.ColorTranslator.ToOle(btnDoublepoint.BackColor)
         btnDoublepoint.BackColor = System.Drawing.ColorTranslator.FromOle(System.Drawing.ColorTranslator.ToOle(btnDoublepoint.BackColor) + 6) '-------Button Farbe_1 wechseln wegen Button wurde gedrückt  -------
@@ -247,7 +247,7 @@ Friend Class frmMain
 
     Private Sub btnDecimalpoint_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnDecimalpoint.Click
         Dim aControl As Control
-        Dim lngBackColor As Double
+        Dim lngBackColor As Integer
 
         caculate1.controlControl(aControl) '------ Controlobjekt festlegen ------
 
@@ -266,7 +266,7 @@ Friend Class frmMain
         Dim Index As Short = btnLetter.GetIndex(eventSender)
 
         Dim aControl As Control
-        Dim lngBackColor As Double
+        Dim lngBackColor As Integer
 
         caculate1.controlControl(aControl) '------ Controlobjekt festlegen ------
         ' A lone "0" or the blank time "00:00:00" is replaced rather than extended, so pressing 5
