@@ -317,7 +317,7 @@ End Function
 ''' Everything is enabled first and then only the True flags disable, so every call resets the whole
 ''' keypad state. A True flag means the button is locked.
 ''' </summary>
-Sub Keylock(ByRef sDRG As Boolean, ByRef sLetter As Boolean, ByRef scaculate As Boolean, ByRef sdoublepoint As Boolean, ByRef sclear As Boolean, ByRef blnSDecimalpoint As Boolean, ByRef stab As Boolean)
+Sub Keylock(ByRef sUnit As Boolean, ByRef sLetter As Boolean, ByRef scaculate As Boolean, ByRef sdoublepoint As Boolean, ByRef sclear As Boolean, ByRef blnSDecimalpoint As Boolean, ByRef stab As Boolean)
 	Dim i As Short
 	
 	frmMain.DefInstance.btnUnit.Enabled = True
@@ -340,7 +340,7 @@ Sub Keylock(ByRef sDRG As Boolean, ByRef sLetter As Boolean, ByRef scaculate As 
 	
 	
 	'Az eingabe sperren
-	If sDRG = True Then frmMain.DefInstance.btnUnit.Enabled = False
+	If sUnit = True Then frmMain.DefInstance.btnUnit.Enabled = False
 	
 	If sLetter = True Then
 		For i = 0 To 9
@@ -370,7 +370,7 @@ End Sub
 ''' virtual keys: keypad digits, top-row digits, keypad decimal and comma, Shift, keypad plus and
 ''' minus, and Tab.
 ''' </summary>
-Sub Keycodecontrol(ByRef KeyCode As Short, ByRef Shift As Short, ByRef sDRG As Boolean, ByRef sLetter As Boolean, ByRef scaculate As Boolean, ByRef sdoublepoint As Boolean, ByRef sclear As Boolean, ByRef blnSDecimalpoint As Boolean, ByRef stab As Boolean)
+Sub Keycodecontrol(ByRef KeyCode As Short, ByRef Shift As Short, ByRef sUnit As Boolean, ByRef sLetter As Boolean, ByRef scaculate As Boolean, ByRef sdoublepoint As Boolean, ByRef sclear As Boolean, ByRef blnSDecimalpoint As Boolean, ByRef stab As Boolean)
 	
 	If KeyCode >= 96 And KeyCode <= 105 And sLetter = False Then KeyCode = 0
 	If KeyCode >= 48 And KeyCode <= 57 And sLetter = False Then KeyCode = 0
