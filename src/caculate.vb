@@ -366,19 +366,17 @@ Sub Keylock(ByRef sUnit As Boolean, ByRef sLetter As Boolean, ByRef scaculate As
 End Sub
 
 ''' <summary>
-''' KeyCode is ByRef. Setting it to 0 swallows the key when its flag is False. The codes are Windows
-''' virtual keys: keypad digits, top-row digits, keypad decimal and comma, Shift, keypad plus and
-''' minus, and Tab.
+''' KeyCode is ByRef. Setting it to Keys.None swallows the key when its flag is False.
 ''' </summary>
 Sub Keycodecontrol(ByRef KeyCode As Short, ByRef Shift As Short, ByRef sUnit As Boolean, ByRef sLetter As Boolean, ByRef scaculate As Boolean, ByRef sdoublepoint As Boolean, ByRef sclear As Boolean, ByRef blnSDecimalpoint As Boolean, ByRef stab As Boolean)
 	
-	If KeyCode >= 96 And KeyCode <= 105 And sLetter = False Then KeyCode = 0
-	If KeyCode >= 48 And KeyCode <= 57 And sLetter = False Then KeyCode = 0
-	If (KeyCode = 110 Or KeyCode = 188) And blnSDecimalpoint = False Then KeyCode = 0
-	If KeyCode = 16 And Shift = 1 And sdoublepoint = False Then KeyCode = 0
-	If KeyCode = 107 And scaculate = False Then KeyCode = 0
-	If KeyCode = 109 And scaculate = False Then KeyCode = 0
-	If KeyCode = 9 And stab = False Then KeyCode = 0
+	If KeyCode >= Keys.NumPad0 And KeyCode <= Keys.NumPad9 And sLetter = False Then KeyCode = Keys.None
+	If KeyCode >= Keys.D0 And KeyCode <= Keys.D9 And sLetter = False Then KeyCode = Keys.None
+	If (KeyCode = Keys.Decimal Or KeyCode = Keys.Oemcomma) And blnSDecimalpoint = False Then KeyCode = Keys.None
+	If KeyCode = Keys.ShiftKey And Shift = 1 And sdoublepoint = False Then KeyCode = Keys.None
+	If KeyCode = Keys.Add And scaculate = False Then KeyCode = Keys.None
+	If KeyCode = Keys.Subtract And scaculate = False Then KeyCode = Keys.None
+	If KeyCode = Keys.Tab And stab = False Then KeyCode = Keys.None
 	
 	
 	

@@ -262,7 +262,7 @@ Friend Class frmMain
     Private Sub btnletter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnLetter.Click
         ' The array index doubles as the digit appended below, so the SetIndex values in the
         ' designer must match the button captions. Keyboard digits reach the same index through
-        ' KeyCode - 96 or KeyCode - 48.
+        ' KeyCode - Keys.NumPad0 or KeyCode - Keys.D0.
         Dim Index As Short = btnLetter.GetIndex(eventSender)
 
         Dim aControl As Control
@@ -588,7 +588,7 @@ Friend Class frmMain
         Dim KeyCode As Short = eventArgs.KeyCode
         ' KeyData carries the modifier bits above the key code, so integer division by &H10000
         ' leaves only them: Shift alone gives 1, Control 2, Alt 4. Pressing the Shift key itself
-        ' yields KeyCode 16 with Shift = 1, which is what the colon shortcut below tests.
+        ' yields Keys.ShiftKey with Shift = 1, which is what the colon shortcut below tests.
         Dim Shift As Short = eventArgs.KeyData \ &H10000
 
         '------------ Sicherheit sperre  ----------------
@@ -626,69 +626,69 @@ Friend Class frmMain
 
         '---------- Keytaste aus und Eingabe Buttonaufruf  --------------
 
-        If KeyCode >= 96 And KeyCode <= 105 Then
-            btnLetter(KeyCode - 96).Focus()
-            btnletter_Click(btnLetter(KeyCode - 96), New System.EventArgs()) 'Keyboad Zahlen (letterbutton)
+        If KeyCode >= Keys.NumPad0 And KeyCode <= Keys.NumPad9 Then
+            btnLetter(KeyCode - Keys.NumPad0).Focus()
+            btnletter_Click(btnLetter(KeyCode - Keys.NumPad0), New System.EventArgs()) 'Keyboad Zahlen (letterbutton)
 
         End If
 
-        If KeyCode >= 48 And KeyCode <= 57 Then
-            btnLetter(KeyCode - 48).Focus()
-            btnletter_Click(btnLetter(KeyCode - 48), New System.EventArgs()) 'Keyboad Zahlen (letterbutton)
+        If KeyCode >= Keys.D0 And KeyCode <= Keys.D9 Then
+            btnLetter(KeyCode - Keys.D0).Focus()
+            btnletter_Click(btnLetter(KeyCode - Keys.D0), New System.EventArgs()) 'Keyboad Zahlen (letterbutton)
         End If
 
-        If KeyCode = 27 Then '------ Esc ------
+        If KeyCode = Keys.Escape Then '------ Esc ------
             btnclearext_Click(btnClearext, New System.EventArgs())
 
         End If
 
-        If KeyCode = 113 Then '------ F2 ------
+        If KeyCode = Keys.F2 Then '------ F2 ------
             btnUnit_Click(btnUnit, New System.EventArgs())
 
         End If
 
-        If KeyCode = 110 Or KeyCode = 188 Then '------ . , ------
+        If KeyCode = Keys.Decimal Or KeyCode = Keys.Oemcomma Then '------ . , ------
             btnDecimalpoint_Click(btnDecimalpoint, New System.EventArgs())
 
         End If
 
-        If KeyCode = 46 Then '------ Entf ------
+        If KeyCode = Keys.Delete Then '------ Entf ------
             btnclear_Click(btnClear, New System.EventArgs())
 
         End If
 
-        If KeyCode = 8 Then '------ Back ------
+        If KeyCode = Keys.Back Then '------ Back ------
             btnBack_Click(btnBack, New System.EventArgs())
 
         End If
 
-        If KeyCode = 107 Then '------ ' + ------
+        If KeyCode = Keys.Add Then '------ ' + ------
             btnoperat_Click(btnOperat(1), New System.EventArgs())
 
         End If
 
-        If KeyCode = 109 Then '------ ' - ------
+        If KeyCode = Keys.Subtract Then '------ ' - ------
             btnoperat_Click(btnOperat(2), New System.EventArgs())
 
         End If
 
-        If KeyCode = 108 Then '------ '= ------
+        If KeyCode = Keys.Separator Then '------ '= ------
             btnSum_Click(btnSum, New System.EventArgs())
 
         End If
 
-        If KeyCode = 9 Then '------ Tab ------
+        If KeyCode = Keys.Tab Then '------ Tab ------
             btntab_Click(btnTab, New System.EventArgs())
         End If
 
         ' This fires on pressing the Shift key alone. Shift held with another key reports that
         ' other key's code instead.
-        If KeyCode = 16 And Shift = 1 Then '------ Sind zwei markiert : punkt ------
+        If KeyCode = Keys.ShiftKey And Shift = 1 Then '------ Sind zwei markiert : punkt ------
             btnDoublepoint_Click(btnDoublepoint, New System.EventArgs())
 
         End If
 
-        If KeyCode = 112 Then '----F1 HTML Hilfe--
+        If KeyCode = Keys.F1 Then '----F1 HTML Hilfe--
             help1.HTMLHelp_ShowTopic("")
 
         End If
