@@ -354,9 +354,9 @@ Sub Keylock(ByRef sUnit As Boolean, ByRef sLetter As Boolean, ByRef scaculate As
 	End If
 	
 	
-	'13 doublepoint sperren
+	'doublepoint sperren
 	If sdoublepoint = True Then frmMain.DefInstance.btnDoublepoint.Enabled = False
-	'13 clear sperren
+	'clear sperren
 	If sclear = True Then frmMain.DefInstance.btnClear.Enabled = False
 	
 	If blnSDecimalpoint = True Then frmMain.DefInstance.btnDecimalpoint.Enabled = False
